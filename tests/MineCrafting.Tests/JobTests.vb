@@ -33,7 +33,7 @@ Public Class JobTests
         Dim main As frmMain = Choose("Armor")
         Assert.Equal({"Boots", "Chestplates", "Helmets", "Leggings"}, main.cboItem.Items.Cast(Of String)())
         Assert.Equal("<Select>", main.cboItem.Text)
-        Assert.True(main.lblItem.Visible AndAlso main.cboItem.Visible AndAlso main.btnCraft.Visible AndAlso main.btnReset.Visible)
+        Assert.Equal({True, True, True, True}, ItemControlsVisible(main))
     End Sub
 
     <Fact>
@@ -68,7 +68,7 @@ Public Class JobTests
         Dim boxes = Answering(AddressOf main.btnReset.PerformClick, "Yes")
         Assert.Equal({"Confirm reset: Are you sure you'd like to reset the fields?", "Successful: Fields were reset."}, boxes)
         Assert.Equal("<Select>", main.cboClass.Text)
-        Assert.False(main.lblItem.Visible OrElse main.cboItem.Visible OrElse main.btnCraft.Visible OrElse main.btnReset.Visible)
+        Assert.Equal({False, False, False, False}, ItemControlsVisible(main))
     End Sub
 
     <Fact>
@@ -79,7 +79,7 @@ Public Class JobTests
         Assert.Equal({"Exit - Reset yes/no?: Would you also like to reset your inputs?"}, boxes)
         Assert.Equal("<Select>", main.cboClass.Text)
         Assert.Equal("<Select>", main.cboItem.Text)
-        Assert.False(main.lblItem.Visible OrElse main.cboItem.Visible OrElse main.btnCraft.Visible OrElse main.btnReset.Visible)
+        Assert.Equal({False, False, False, False}, ItemControlsVisible(main))
         Assert.True(info.IsDisposed)
     End Sub
 

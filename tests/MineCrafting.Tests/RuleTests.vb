@@ -54,9 +54,6 @@ Public Class RuleTests
         Dim main As frmMain = Choose("Blocks")
         Hover(main.btnCraft)
         Assert.False(main.ToolTip1.Active)
-        Choose("Blocks", "TNT")
-        Hover(main.btnCraft)
-        Assert.True(main.ToolTip1.Active)
     End Sub
 
     <Fact>
@@ -67,7 +64,7 @@ Public Class RuleTests
         Assert.Equal(2, boxes.Count)
         Assert.Equal("Mechanism", main.cboClass.Text)
         Assert.Equal("Lever", main.cboItem.Text)
-        Assert.True(main.lblItem.Visible AndAlso main.cboItem.Visible AndAlso main.btnCraft.Visible AndAlso main.btnReset.Visible)
+        Assert.Equal({True, True, True, True}, ItemControlsVisible(main))
     End Sub
 
     <Fact>

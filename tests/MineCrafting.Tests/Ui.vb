@@ -27,6 +27,10 @@ Friend Module Ui
         Return MineCrafting.My.Forms.Form2
     End Function
 
+    Friend Function ItemControlsVisible(ByVal main As frmMain) As Boolean()
+        Return {main.lblItem.Visible, main.cboItem.Visible, main.btnCraft.Visible, main.btnReset.Visible}
+    End Function
+
     Friend Sub Hover(ByVal control As Control)
         GetType(Control).GetMethod("OnMouseHover", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
