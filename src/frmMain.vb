@@ -149,7 +149,7 @@ Public Class frmMain
                 Form2.Show()
 
             Case "Stew"
-                Form2.lblItemTitle.Text = "Murshroom stew:"
+                Form2.lblItemTitle.Text = "Mushroom stew:"
                 Form2.PictureBox1.Image = My.Resources.Stew
                 Form2.Show()
 

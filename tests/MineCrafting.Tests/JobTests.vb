@@ -38,12 +38,12 @@ Public Class JobTests
 
     <Fact>
     Public Sub CraftShowsTheItemsTitleAndPictureInForm2()
-        Dim main As frmMain = Choose("Food", "Cake")
+        Dim main As frmMain = Choose("Food", "Stew")
         Assert.Same(main.btnCraft, main.AcceptButton)
         Dim info As Form2 = Craft(main)
         Assert.True(info.Visible)
         Assert.Equal("Item information", info.Text)
-        Assert.Equal("Cake:", info.lblItemTitle.Text)
+        Assert.Equal("Mushroom stew:", info.lblItemTitle.Text)
         Assert.NotNull(info.PictureBox1.Image)
     End Sub
 
