@@ -859,12 +859,10 @@ Public Class frmMain
 
     Private Sub btnCraft_MouseHover(sender As Object, e As System.EventArgs) Handles btnCraft.MouseHover
 
-        ' Setting Active to False turns off every tip on ToolTip1, including btnReset's.
-        ' btnReset_MouseHover does not turn it back on, so tips return only after a hover over
-        ' btnCraft with an item chosen.
-        If cboItem.Text = "<Select>" Then
+        ' With no item chosen only btnCraft's tip is removed, so btnReset's tip stays on ToolTip1.
+        If cboItem.Text = "<Select>" Or cboItem.Text = "" Then
 
-            ToolTip1.Active = False
+            ToolTip1.SetToolTip(btnCraft, Nothing)
 
         Else
 

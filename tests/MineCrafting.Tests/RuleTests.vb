@@ -50,10 +50,18 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub CraftTipIsOffWithNoItemChosen()
-        Dim main As frmMain = Choose("Blocks")
-        Hover(main.btnCraft)
-        Assert.False(main.ToolTip1.Active)
+    Public Sub CraftTipIsOffWithNoItemChosenAndResetTipStays()
+        Dim main As frmMain = Choose("Blocks", "Clay")
+        For Each text As String In {"<Select>", ""}
+            Hover(main.btnCraft)
+            main.cboItem.Text = text
+            Hover(main.btnCraft)
+            Hover(main.btnReset)
+            Assert.Equal("", main.ToolTip1.GetToolTip(main.btnCraft))
+            Assert.True(main.ToolTip1.Active)
+            Assert.Equal("Press to reset the items.", main.ToolTip1.GetToolTip(main.btnReset))
+            main.cboItem.Text = "Clay"
+        Next
     End Sub
 
     <Fact>
