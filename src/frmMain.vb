@@ -866,7 +866,6 @@ Public Class frmMain
 
         Else
 
-            ToolTip1.Active = True
             ' This runs on every hover. Setting the same text again replaces the earlier entry for
             ' btnCraft and adds nothing new.
             ToolTip1.SetToolTip(btnCraft, "Press to get crafting details!")
@@ -877,8 +876,7 @@ Public Class frmMain
 
     Private Sub btnReset_MouseHover(sender As Object, e As System.EventArgs) Handles btnReset.MouseHover
 
-        ' The tip is registered on the first hover, and ToolTip1 shows it only while Active is
-        ' True.
+        ' The tip is registered on the first hover.
         ToolTip1.SetToolTip(btnReset, "Press to reset the items.")
 
     End Sub
