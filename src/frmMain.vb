@@ -12,12 +12,10 @@ Public Class frmMain
             MessageBox.Show("Please choose an item to craft.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 
-        Dim CarftItemDetail As String = cboItem.Text
-
         ' Every Case string must equal, character for character, a key added in
         ' cboClass_SelectedIndexChanged. A key that matches no Case shows nothing and gives no
         ' message. cboItem is also editable, so typed text works only if it equals a key exactly.
-        Select Case CarftItemDetail
+        Select Case cboItem.Text
 
             Case "Helmets"
                 ' Form2 is used by its type name, so Visual Basic supplies its default instance.
@@ -543,9 +541,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub cboClass_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboClass.SelectedIndexChanged
 
-        Dim ITEM As String = cboClass.Text
-
-        Select Case ITEM
+        Select Case cboClass.Text
 
             Case "Basic"
                 ' These four controls start hidden in the designer. Any valid category shows them,
