@@ -4,12 +4,12 @@ Public Class Form2
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        Dim btn As Byte
+        Dim btn As DialogResult
         btn = MessageBox.Show("Would you also like to reset your inputs?", "Exit - Reset yes/no?", MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         Select Case btn
-            ' 6 is the value of DialogResult.Yes; any other answer, No included, only closes the
+            ' Yes also resets frmMain's choices; any other answer, No included, only closes the
             ' window.
-            Case 6
+            Case DialogResult.Yes
                 frmMain.cboClass.Text = "<Select>"
                 frmMain.cboItem.Text = "<Select>"
                 ' Hide the controls that depend on a chosen category, matching the cleared choices

@@ -749,9 +749,7 @@ Public Class frmMain
 
     Private Sub btnReset_Click(sender As System.Object, e As System.EventArgs) Handles btnReset.Click
 
-        ' MessageBox.Show returns a DialogResult, narrowed here to Byte. Yes is 6 and fits in a
-        ' Byte, so the comparison below works on that number.
-        Dim DR As Byte = MessageBox.Show("Are you sure you'd like to reset the fields?", "Confirm reset", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        Dim DR As DialogResult = MessageBox.Show("Are you sure you'd like to reset the fields?", "Confirm reset", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
         If DR = DialogResult.Yes Then
 
@@ -839,12 +837,10 @@ Public Class frmMain
 
     Private Sub UpdateToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
 
-        ' The result is stored as Byte, as in btnReset_Click. MsgBoxResult.Yes and
-        ' DialogResult.Yes are both 6, so the comparison below holds with either enum. The version
-        ' text "v1.8" also appears in the About message, so change both together.
-        Dim DR As Byte = MessageBox.Show("Current version: v1.8 Minecraft crafting guide." & Environment.NewLine & Environment.NewLine & "Check for updates?", "Update the current version", MessageBoxButtons.YesNo)
+        ' The version text "v1.8" also appears in the About message, so change both together.
+        Dim DR As DialogResult = MessageBox.Show("Current version: v1.8 Minecraft crafting guide." & Environment.NewLine & Environment.NewLine & "Check for updates?", "Update the current version", MessageBoxButtons.YesNo)
 
-        If DR = MsgBoxResult.Yes Then
+        If DR = DialogResult.Yes Then
 
             ' Only a Yes answer opens the page. Any other result leaves the application as it is.
             System.Diagnostics.Process.Start("http://www.mediafire.com/minecraftapp")
